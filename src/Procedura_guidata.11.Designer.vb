@@ -11,7 +11,7 @@ Partial Class Procedura_guidata
     Friend WithEvents Label43 As System.Windows.Forms.Label
     Friend WithEvents Label47 As System.Windows.Forms.Label
     Friend WithEvents Label53 As System.Windows.Forms.Label
-    Friend WithEvents DratefenGroupBox4 As Dratefen.DratefenGroupBox
+    Friend WithEvents DratefenGroupBox4 As EasyZ203.DratefenGroupBox
     Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
     Friend WithEvents Label61 As System.Windows.Forms.Label
     Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
