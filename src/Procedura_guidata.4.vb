@@ -303,7 +303,7 @@ Partial Public Class Procedura_guidata
 
             If cmbModbusParity.SelectedIndex = 0 Then
                 myParity = Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+            ElseIf cmbModbusParity.SelectedIndex = 2 Then
                 myParity = Parity.Even
             Else
                 myParity = Parity.Odd
@@ -509,7 +509,7 @@ Partial Public Class Procedura_guidata
                     Return False
                 End If
 
-                NumericUpDownInitContatore.Value = val(0) * 256 + val(1)
+                NumericUpDownInitContatore.Value = getUnsignedLong(val, 0)
 
                 'ora leggo che cosa è stato impostato sul dipswitch lo faccio solo se esso risulta differente da 0,
                 '0 indica che non è stato impostato nulla e allora lascio tutto come sta o com'era in precedenza oppure
@@ -701,10 +701,6 @@ Partial Public Class Procedura_guidata
                 EsciDaTestConfigurazione()
                 rcvModbusError(Nothing)
                 Return
-            End If
-
-            If mCom.Serial_isOpen() Then
-                mCom.Serial_Close()
             End If
 
             Dim val() As Integer = {}
@@ -911,8 +907,7 @@ Partial Public Class Procedura_guidata
                 End If
 
 
-                'uso quel casino per carcolare l'energia. val(i) < 65535 è solo per esser facile
-                TextBoxEnergia.Text = (val(0) * 65535) + val(1)
+                TextBoxEnergia.Text = getUnsignedLong(val, 0)
                 'ora prendo dal 200 le misure
                 val = mRtu.Read_Holding_Registers(200, 2)
                 If val.Length = 0 Then

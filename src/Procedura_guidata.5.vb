@@ -99,7 +99,7 @@ Partial Public Class Procedura_guidata
         MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem1})
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         wkdir = clsINI.INI_LEGGI(inifile, sezGenerale, keyWkDir, "")
         Dim dlg As New FolderBrowserDialog()
         dlg.Description = My.Resources.WorkDir
@@ -648,7 +648,7 @@ Partial Public Class Procedura_guidata
         setOffline(True)
     End Sub
 
-    Private Sub ButtonOfflineZ203_1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonOfflineZ203_1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonOfflineZ203_1.Click
         TipoDispositivo = "Z203-1"
         stato = 7
         nuovaTab()
@@ -657,7 +657,7 @@ Partial Public Class Procedura_guidata
         setOffline(True)
     End Sub
 
-    Private Sub ComboBoxReinitContatore_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxReinitContatore_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxReinitContatore.SelectedIndexChanged
         If ComboBoxReinitContatore.SelectedIndex = 0 Then
             LabelValoreIniziale.Visible = False
             NumericUpDownInitContatore.Visible = False
@@ -667,7 +667,7 @@ Partial Public Class Procedura_guidata
         End If
     End Sub
 
-    Private Sub ComboBoxEnableOutput_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxEnableOutput_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxEnableOutput.SelectedIndexChanged
         If ComboBoxEnableOutput.SelectedIndex = 0 Then
             LabelDigOut1.Visible = False
             LabelDigOut2.Visible = False

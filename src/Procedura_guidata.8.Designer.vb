@@ -66,4 +66,5 @@ Partial Class Procedura_guidata
     Friend WithEvents Label136 As System.Windows.Forms.Label
     Friend WithEvents Label104 As System.Windows.Forms.Label
     Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
 End Class
