@@ -1,5 +1,3 @@
-Imports EasyZ203
-
 Public Class DialogTests
 
     ' Shows dlg modally; a timer waits until it is among the open forms, then runs azione on it.

@@ -1,5 +1,3 @@
-Imports EasyZ203
-
 Public Class IniTests
     Implements IDisposable
 
