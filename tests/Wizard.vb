@@ -62,7 +62,7 @@ Public Class Wizard
         Application.DoEvents()
     End Sub
 
-    ' The page shown now: its index in the wizard's pages (stato).
+    ' The page shown now (tabs(stato)).
     Public ReadOnly Property Pagina As TabPage
         Get
             Return F.TabControl1.TabPages(0)
