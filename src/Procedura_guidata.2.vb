@@ -346,9 +346,9 @@ Partial Public Class Procedura_guidata
             Dim rg(-1) As Integer
             rg = mRtu.Read_Holding_Registers(0, 1) '0 modello potenza-tensione
             If rg.Length = 1 Then
-                ' A register value of 4864 gives 4864 / 256 = 19, read as Z203, and 18176 gives
-                ' 71, read as Z203-1. Any other model closes the port and returns False.
-                Dim modello As Integer = rg(0) / 256
+                ' The high byte is the model: 4864 gives 4864 \ 256 = 19, read as Z203, and 18176
+                ' gives 71, read as Z203-1. Any other model closes the port and returns False.
+                Dim modello As Integer = rg(0) \ 256
                 If modello = 19 Then
                     TipoDispositivo = "Z203"
                     ' On success the port is left open, and every failure path closes it.

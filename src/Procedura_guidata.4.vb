@@ -96,7 +96,7 @@ Partial Public Class Procedura_guidata
                 val(1) = ComboBoxTipoUscitaZ203_1.SelectedIndex * 2
                 val(2) = ComboBoxRitrasmissioneZ203_1.SelectedIndex
 
-                mRtu.Write_Multiple_Register(6, 3, val)
+                reply = mRtu.Write_Multiple_Register(6, 3, val)
                 If reply.Length = 0 Then
                     Dim ex As Exception = Nothing
                     sendModbusError(ex, sh)
@@ -135,7 +135,7 @@ Partial Public Class Procedura_guidata
                 setFloat(val, 10, NumericUpDownEnergyRatio.Value)
 
                 'scrivo tutto tranne l'energia
-                mRtu.Write_Multiple_Register(109, 12, val)
+                reply = mRtu.Write_Multiple_Register(109, 12, val)
                 If reply.Length = 0 Then
                     Dim ex As Exception = Nothing
                     sendModbusError(ex, sh)
@@ -153,13 +153,13 @@ Partial Public Class Procedura_guidata
                     val(1) = myEnergyRatio And &HFFFF
                     val(0) = (myEnergyRatio And &HFFFF0000) / (2 ^ 16)
 
-                    mRtu.Write_Multiple_Register(102, 2, val)
+                    reply = mRtu.Write_Multiple_Register(102, 2, val)
                     If reply.Length = 0 Then
                         Dim ex As Exception = Nothing
                         sendModbusError(ex, sh)
                         Return False
                     End If
-                    mRtu.Write_Single_Register(101, 47818)
+                    reply = mRtu.Write_Single_Register(101, 47818)
                     If reply.Length = 0 Then
                         Dim ex As Exception = Nothing
                         sendModbusError(ex, sh)
@@ -341,7 +341,7 @@ Partial Public Class Procedura_guidata
             NumericUpDownModbusNewAddr.Value = val(0)
 
             NumericUpDownModbusDelayResponse.Value = val(1) And &HFF
-            val(1) = val(1) / 256
+            val(1) = val(1) \ 256
             ComboBoxNewBaud.SelectedIndex = val(1)
 
             pBar2.Value = 33

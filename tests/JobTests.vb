@@ -13,12 +13,13 @@ Public Class JobTests
         Return CType(immagine, Bitmap).GetPixel(0, 0)
     End Function
 
-    ' Writes a register of the stand-in at address 1, as a test's own step.
-    Private Shared Sub Registro(r As Integer, valore As Integer)
+    ' Writes a register of the stand-in (at address 1 unless told), as a test's own step.
+    Private Shared Sub Registro(r As Integer, valore As Integer, Optional indirizzo As Integer = 1)
         Dim com As New Controlli.clsSeriale()
         Dim rtu As New Controlli.clsModbus()
         com.Serial_Open("/dev/ttyUSB0", 9600, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 100, IO.Ports.Handshake.None)
         rtu.Modbus_setSerial(com)
+        rtu.Address = indirizzo
         Assert.Equal(8, rtu.Write_Single_Register(r, valore).Length)
         com.Serial_Close()
     End Sub
@@ -60,6 +61,8 @@ Public Class JobTests
     <InlineData("Z203-1")>
     Public Sub ConnessioneManuale_PortaAlMenu(modello As String)
         DeviceStandIn.Start(modello, 4, 912)
+        ' The model is the high byte of register 0, whatever its low byte holds.
+        Registro(0, If(modello = "Z203", 19, 71) * 256 + 128, 4)
         w = New Wizard()
         w.Connetti(4)
         Assert.Same(w.F.TabPage27, w.Pagina)
@@ -200,13 +203,14 @@ Public Class JobTests
     Public Sub CaricaDaStrumento(modello As String)
         DeviceStandIn.Start(modello, 1, 912)
         Registro(3, 200)
+        Registro(2, 3 * 256 + 200)        ' 9600 bps, response delay 200
         w = New Wizard()
         w.Connetti()
         w.Clic(w.F.btnModCfg)
         w.Clic(w.F.btnLoadStrum)
         Assert.Same(w.F.TabPage29, w.Pagina)
         Assert.Equal(Testo("ReadOk"), w.Messaggi.Last())
-        Assert.Equal({3, 0, 1}, {w.F.ComboBoxNewBaud.SelectedIndex, w.F.ComboBoxNewParity.SelectedIndex, CInt(w.F.NumericUpDownModbusNewAddr.Value)})
+        Assert.Equal({3, 0, 1, 200}, {w.F.ComboBoxNewBaud.SelectedIndex, w.F.ComboBoxNewParity.SelectedIndex, CInt(w.F.NumericUpDownModbusNewAddr.Value), CInt(w.F.NumericUpDownModbusDelayResponse.Value)})
         If modello = "Z203" Then
             Assert.Equal({1, 100}, {w.F.ComboBoxPresenzaTA.SelectedIndex, CInt(w.F.NumericUpDownTARatio.Value)})
         Else
@@ -237,6 +241,12 @@ Public Class JobTests
         w.Clic(w.F.btnSendStrum)
         Assert.Equal(Testo("SendOk"), w.Messaggi.Last())
         Assert.True(Scritto("write 1-1: 256") And Scritto("write 2-2: 778") And Scritto("write 101-101: 25856"))
+
+        ' A Z203 put on the line in its place refuses the Z203-1's registers 6-8.
+        DeviceStandIn.Start("Z203", 1, 912)
+        w.Clic(w.F.btnSendStrum)
+        Assert.Equal(Testo("SendErr"), w.Messaggi.Last())
+        DeviceStandIn.Start("Z203-1", 1, 912)
 
         w.Clic(w.F.btnSendMultipleStrum)
         Assert.Same(w.F.TabPage10, w.Pagina)

@@ -79,8 +79,8 @@ Public Class ModbusTests
         Assert.Equal({atteso}, rtu.Read_Holding_Registers(0, 1))
         Assert.Equal({912}, rtu.Read_Holding_Registers(4, 1))
         Assert.Equal(8, rtu.Write_Single_Register(3, 47818).Length)
-        Assert.Equal(8, rtu.Write_Multiple_Register(6, 2, {1, 2, 3}).Length)
-        Assert.Equal({47818, 912, 0, 1, 2, 0}, rtu.Read_Holding_Registers(3, 6))
+        Assert.Equal(8, rtu.Write_Multiple_Register(9, 2, {1, 2, 3}).Length)
+        Assert.Equal({47818, 912, 0, 0, 0, 0, 1, 2, 0}, rtu.Read_Holding_Registers(3, 9))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

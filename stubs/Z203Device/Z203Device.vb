@@ -6,10 +6,11 @@ Imports System.Collections.Concurrent
 Module Z203Device
     Dim reg(249) As Integer
     Dim addr As Integer
+    Dim z2031 As Boolean
 
     Sub Main(ByVal args() As String)
         addr = CInt(args(1))
-        Dim z2031 As Boolean = args(0) = "Z203-1"
+        z2031 = args(0) = "Z203-1"
         reg(0) = If(z2031, 71, 19) * 256
         reg(1) = addr * 256               ' parity None
         reg(2) = 3 * 256 + 1              ' 9600 bps, delay 1
@@ -77,7 +78,9 @@ Module Z203Device
         Dim n As Integer = If(fn = 6, 1, f(4) * 256 + f(5))
         Dim a As New List(Of Byte) From {f(0), f(1)}
         Dim vals As New List(Of Integer)
-        If n < 1 OrElse n > 125 OrElse start + n > reg.Length OrElse (fn = 16 AndAlso f(6) <> 2 * n) Then
+        ' A Z203 has none of the Z203-1's registers 6-8 and 101-120 to write.
+        Dim soloZ2031 As Boolean = fn <> 3 AndAlso (start <= 8 AndAlso start + n > 6 OrElse start <= 120 AndAlso start + n > 101)
+        If n < 1 OrElse n > 125 OrElse start + n > reg.Length OrElse (fn = 16 AndAlso f(6) <> 2 * n) OrElse (soloZ2031 AndAlso Not z2031) Then
             a(1) = CByte(fn + 128)
             a.Add(2)                      ' illegal data address
             Console.Error.WriteLine("refused function {0} at {1}, {2} registers", fn, start, n)
