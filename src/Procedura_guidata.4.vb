@@ -398,6 +398,7 @@ Partial Public Class Procedura_guidata
                     ComboBoxRitrasmissione.SelectedIndex = 4
                 Else
                     ComboBoxRitrasmissione.SelectedIndex = 0
+                    mCom.Serial_Close()
                     visualizzaMsgErrore(My.Resources.WrongDipSwitch + "SW2 - 6, 7, 8", Nothing)
                     Return False
                 End If
@@ -411,6 +412,7 @@ Partial Public Class Procedura_guidata
                     visualizzaMsgErrore(My.Resources.WrongDipSwitch + "SW2 - 4, 5", Nothing)
                     ComboBoxScalaturaUscita.SelectedIndex = 0
                     ComboBoxRitrasmissione.SelectedIndex = 0
+                    mCom.Serial_Close()
                     Return False
                 End If
 

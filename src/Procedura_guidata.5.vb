@@ -148,9 +148,10 @@ Partial Public Class Procedura_guidata
     Private Sub checkVersione()
         Dim versioneDisponibile As Version = Nothing
         Dim urlAggiornamento As String = ""
+        Dim reader As XmlTextReader = Nothing
         Try
             Dim urlVersione As String = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
-            Dim reader As New XmlTextReader(urlVersione)
+            reader = New XmlTextReader(urlVersione)
             ' With no resolver, external DTDs and entities referenced by the document are not
             ' fetched.
             reader.XmlResolver = Nothing
@@ -187,6 +188,7 @@ Partial Public Class Procedura_guidata
                 visualizzaMsg(My.Resources.versioneAggiornata)
             End If
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
         End Try
     End Sub
@@ -251,7 +253,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub Timer2_action()
         Try
-            Dim indiceSelezionato As Integer = cmbModbusCom.SelectedIndex
+            Dim portaSelezionata As Object = cmbModbusCom.SelectedItem
             Dim porte As String() = mCom.Get_Serial()
             ' Sort then Reverse gives descending string order, not numeric.
             ' {"COM1","COM10","COM3"} becomes COM3, COM10, COM1.
@@ -262,10 +264,9 @@ Partial Public Class Procedura_guidata
                 cmbModbusCom.Items.Add(porte(i))
             Next
             If porte.Length > 0 Then
-                ' The old selection is restored by position, not by port name. If the list shrank,
-                ' the index is out of range, the empty Catch absorbs the exception, and nothing is
-                ' selected.
-                cmbModbusCom.SelectedIndex = indiceSelezionato
+                ' The old selection is restored by port name. A port no longer listed leaves
+                ' nothing selected.
+                cmbModbusCom.SelectedItem = portaSelezionata
             End If
         Catch ex As Exception
         End Try
