@@ -823,14 +823,14 @@ Partial Public Class Procedura_guidata
                 Dim etFlag As Boolean = False
                 val(0) = val(0) >> 8
                 ' p is reused as the retransmitted measurement and fi as its full-scale value.
-                ' Full scale is 500 V for voltage, 5×ratio for current, 2500×ratio for active
-                ' power, 1 for cos φ and 2500 for reactive power. Any other code shows dashes.
+                ' Full scale is 500 V for voltage, 5×ratio A for current (read in mA), 2500×ratio
+                ' for active and reactive power and 1 for cos φ. Any other code shows dashes.
                 If (val(0) And &H7) = 0 Then 'con queste modifiche diventa uscita 0
                     p = v
                     fi = 500
                     gr = My.Resources.TensioneRMS
                 ElseIf (val(0) And &H7) = 1 Then
-                    p = a
+                    p = a / 1000
                     fi = 5 * rapporto
                     gr = My.Resources.CorrenteRMS
                 ElseIf (val(0) And &H7) = 2 Then
@@ -842,8 +842,8 @@ Partial Public Class Procedura_guidata
                     fi = 1
                     gr = My.Resources.CosFi
                 ElseIf (val(0) And &H7) = 5 Then
-                    p = pr * rapporto
-                    fi = 2500
+                    p = pr
+                    fi = 2500 * rapporto
                     gr = My.Resources.PotenzaReattiva
                 Else
                     etFlag = True

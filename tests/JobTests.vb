@@ -296,6 +296,18 @@ Public Class JobTests
         Assert.Equal({Testo("TensioneRMS"), "4.60 V"}, {w.F.TextBoxComplessivo2.Text, w.F.TextBoxComplessivo.Text})
         Assert.Equal(modello = "Z203-1", w.F.TextBoxEnergia.Visible AndAlso w.F.TextBoxEnergia.Text = "1234")
         Assert.Equal(Colore(Global.EasyZ203.My.Resources.Resources.led_acceso), Colore(w.F.picLedErroreZeroCross.BackgroundImage))
+        If modello = "Z203" Then
+            ' The Z203's output is worked out here: 1000 mA of 5 A, then 2500 var of 5000 (CT ratio 10).
+            Registro(99, &H100)
+            Assert.True(w.Attendi(Function() w.F.TextBoxComplessivo2.Text = Testo("CorrenteRMS")))
+            Assert.Equal("2.00 V", w.F.TextBoxComplessivo.Text)
+            Registro(3, 20)
+            Registro(88, &H451C)
+            Registro(89, &H4000)
+            Registro(99, &H500)
+            Assert.True(w.Attendi(Function() w.F.TextBoxComplessivo2.Text = Testo("PotenzaReattiva")))
+            Assert.Equal("5.00 V", w.F.TextBoxComplessivo.Text)
+        End If
 
         w.F.numModbusAddr.Value = 9
         Assert.True(w.Attendi(Function() w.Pagina Is w.F.TabPage30))
