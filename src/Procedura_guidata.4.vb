@@ -496,7 +496,7 @@ Partial Public Class Procedura_guidata
                 End If
 
                 ' setto soglia contatore e ratio energia
-                NumericUpDownDigitalOutputEnergyRatio.Value = val(0) * 65536 + val(1)
+                NumericUpDownDigitalOutputEnergyRatio.Value = val(0) * 65536L + val(1)
 
                 NumericUpDownEnergyRatio.Value = getFloat(val, 2)
 

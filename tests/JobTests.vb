@@ -204,6 +204,8 @@ Public Class JobTests
         DeviceStandIn.Start(modello, 1, 912)
         Registro(3, 200)
         Registro(2, 3 * 256 + 200)        ' 9600 bps, response delay 200
+        If modello = "Z203-1" Then Registro(117, &HB2D0)   ' threshold 3,000,000,000 = &HB2D05E00
+        If modello = "Z203-1" Then Registro(118, &H5E00)
         w = New Wizard()
         w.Connetti()
         w.Clic(w.F.btnModCfg)
@@ -215,6 +217,7 @@ Public Class JobTests
             Assert.Equal({1, 100}, {w.F.ComboBoxPresenzaTA.SelectedIndex, CInt(w.F.NumericUpDownTARatio.Value)})
         Else
             Assert.Equal({1, 100, 500, 1234}, {w.F.ComboBoxPresenzaTAZ203_1.SelectedIndex, CInt(w.F.NumericUpDownTARatioZ203_1.Value), CInt(w.F.NumericUpDownStart2.Value), CInt(w.F.NumericUpDownInitContatore.Value)})
+            Assert.Equal(3000000000D, w.F.NumericUpDownDigitalOutputEnergyRatio.Value)
         End If
     End Sub
 
