@@ -92,11 +92,9 @@ Partial Public Class Procedura_guidata
     ''' keeps only the keys written up to that point.
     ''' </summary>
     Private Function encodeCmb(ByRef c As ComboBox) As String
-        Dim ris As String
         Dim indice As Integer
         indice = c.SelectedIndex
-        ris = CStr(c.Items(indice)) + "," + String.Format("{0}", indice)
-        Return ris
+        Return CStr(c.Items(indice)) + "," + String.Format("{0}", indice)
     End Function
 
     ''' <summary>
@@ -106,9 +104,7 @@ Partial Public Class Procedura_guidata
     ''' already changed.
     ''' </summary>
     Private Sub decodeCmb(ByRef c As ComboBox, s As String)
-        Dim pvs As String
-        pvs = s.Substring(s.IndexOf(",") + 1)
-        c.SelectedIndex = pvs
+        c.SelectedIndex = s.Substring(s.IndexOf(",") + 1)
     End Sub
     Private Sub btnLoadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadFile.Click
         Try

@@ -54,8 +54,7 @@ Partial Public Class Procedura_guidata
             ' An empty reply is the only failure signal from the Modbus layer. The error is
             ' reported with a null exception.
             If reply.Length = 0 Then
-                Dim ex As Exception = Nothing
-                sendModbusError(ex, sh)
+                sendModbusError(Nothing, sh)
                 Return False
             End If
 
@@ -68,8 +67,7 @@ Partial Public Class Procedura_guidata
             val(0) = val(0) + NumericUpDownModbusDelayResponse.Value
             reply = mRtu.Write_Single_Register(2, val(0))
             If reply.Length = 0 Then
-                Dim ex As Exception = Nothing
-                sendModbusError(ex, sh)
+                sendModbusError(Nothing, sh)
                 Return False
             End If
 
@@ -83,8 +81,7 @@ Partial Public Class Procedura_guidata
 
                 reply = mRtu.Write_Single_Register(3, val(0))
                 If reply.Length = 0 Then
-                    Dim ex As Exception = Nothing
-                    sendModbusError(ex, sh)
+                    sendModbusError(Nothing, sh)
                     Return False
                 End If
 
@@ -98,8 +95,7 @@ Partial Public Class Procedura_guidata
 
                 reply = mRtu.Write_Multiple_Register(6, 3, val)
                 If reply.Length = 0 Then
-                    Dim ex As Exception = Nothing
-                    sendModbusError(ex, sh)
+                    sendModbusError(Nothing, sh)
                     Return False
                 End If
 
@@ -137,8 +133,7 @@ Partial Public Class Procedura_guidata
                 'scrivo tutto tranne l'energia
                 reply = mRtu.Write_Multiple_Register(109, 12, val)
                 If reply.Length = 0 Then
-                    Dim ex As Exception = Nothing
-                    sendModbusError(ex, sh)
+                    sendModbusError(Nothing, sh)
                     Return False
                 End If
 
@@ -155,14 +150,12 @@ Partial Public Class Procedura_guidata
 
                     reply = mRtu.Write_Multiple_Register(102, 2, val)
                     If reply.Length = 0 Then
-                        Dim ex As Exception = Nothing
-                        sendModbusError(ex, sh)
+                        sendModbusError(Nothing, sh)
                         Return False
                     End If
                     reply = mRtu.Write_Single_Register(101, 47818)
                     If reply.Length = 0 Then
-                        Dim ex As Exception = Nothing
-                        sendModbusError(ex, sh)
+                        sendModbusError(Nothing, sh)
                         Return False
                     End If
                     ' The 500 ms pause separates the two commands written to register 101.
@@ -184,8 +177,7 @@ Partial Public Class Procedura_guidata
 
                 reply = mRtu.Write_Single_Register(3, val(0))
                 If reply.Length = 0 Then
-                    Dim ex As Exception = Nothing
-                    sendModbusError(ex, sh)
+                    sendModbusError(Nothing, sh)
                     Return False
                 End If
 
@@ -788,7 +780,6 @@ Partial Public Class Procedura_guidata
             End If
             Dim fi As Decimal = getFloat(val, 0)
             TextBoxMisuraCOSFI.Text = String.Format("{0:0.000}", getFloat(val, 0))
-            TextBoxMisuraCOSFI.Text = TextBoxMisuraCOSFI.Text
 
             pBarReading.Value = 60
 

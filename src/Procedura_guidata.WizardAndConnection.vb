@@ -212,10 +212,9 @@ Partial Public Class Procedura_guidata
     End Sub
     Private Sub showStatoConnesso()
         txtStato.Text = My.Resources.StConnesso
-        Dim parole() As String = New String(2) {}
         ' The resource text must contain "Z-203" exactly once. The device type takes its place and
         ' the firmware number is appended at the end, so fw 912 ends the text with "912".
-        parole = Split(txtStato.Text, "Z-203")
+        Dim parole() As String = Split(txtStato.Text, "Z-203")
         txtStato.Text = parole(0) & TipoDispositivo & parole(1) & String.Format("{0}", fw)
 
     End Sub
@@ -236,8 +235,7 @@ Partial Public Class Procedura_guidata
     'ricerca lo strumento solo offline,
     'se vi e' una connessione valida (strumento connesso) ferma il ciclo
     Private Function ricercaOffline() As Boolean
-        Dim s() As String = New String(-1) {}
-        s = mCom.Get_Serial
+        Dim s() As String = mCom.Get_Serial
         Array.Sort(s)
         Array.Reverse(s)
         If s.Length > 0 Then
@@ -343,8 +341,7 @@ Partial Public Class Procedura_guidata
             mRtu.nRetry = 1
             mRtu.Timeout = 300
             mRtu.Address = addr
-            Dim rg(-1) As Integer
-            rg = mRtu.Read_Holding_Registers(0, 1) '0 modello potenza-tensione
+            Dim rg() As Integer = mRtu.Read_Holding_Registers(0, 1) '0 modello potenza-tensione
             If rg.Length = 1 Then
                 ' The high byte is the model: 4864 gives 4864 \ 256 = 19, read as Z203, and 18176
                 ' gives 71, read as Z203-1. Any other model closes the port and returns False.
@@ -401,8 +398,7 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 800
             mRtu.Address = addr
 
-            Dim rg(-1) As Integer
-            rg = mRtu.Read_Holding_Registers(4, 1)
+            Dim rg() As Integer = mRtu.Read_Holding_Registers(4, 1)
             If rg.Length = 1 Then
                 fw = rg(0)
                 ' Firmware below 910 is refused, but fw keeps the value read even then. A reply of
