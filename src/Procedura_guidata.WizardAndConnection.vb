@@ -553,7 +553,7 @@ Partial Public Class Procedura_guidata
         s = s.Substring(s.IndexOf(",") + 1)
         ' The speed is the text before the first space of the baud combo item picked by the
         ' entry's first field, so that index must exist in the combo.
-        Dim ss As String = cmbModbusBaud.Items.Item(Integer.Parse(index))
+        Dim ss As String = cmbModbusBaud.Items.Item(v_i)
         Dim Vel As String = ss.Substring(0, ss.IndexOf(" "))
         Dim serPar As String = s.Substring(0, s.IndexOf(","))
 
